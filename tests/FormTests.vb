@@ -59,7 +59,7 @@ Public Class frmMainTests
 
     <Fact>
     Public Sub StartShowsTheScrambledWordAndBackReturnsToTheSameGame()
-        Dim word As String = StartNewGame()
+        StartNewGame()
         Dim game As TebakKata.frmMain = forms.frmMain
         Assert.True(game.Visible)
         Assert.False(forms.Form2.Visible)
