@@ -7,8 +7,8 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The words are the fruit names under Form2's pictures, so the two screens cannot disagree.
-        For Each name As Label In New Label() {Form2.Label1, Form2.Label2, Form2.Label3, Form2.Label4, Form2.Label5, Form2.Label6, Form2.Label7, Form2.Label8}
-            words.Add(name.Text)
+        For Each fruitLabel As Label In New Label() {Form2.Label1, Form2.Label2, Form2.Label3, Form2.Label4, Form2.Label5, Form2.Label6, Form2.Label7, Form2.Label8}
+            words.Add(fruitLabel.Text)
         Next
         NextWord()
     End Sub

@@ -53,8 +53,8 @@ Public Class frmMainTests
     ' The fruit name under Form2's pictures that has the same letters.
     Private Function AnswerFor(ByVal scrambled As String) As String
         Dim letters As Func(Of String, String) = Function(s) String.Concat(s.OrderBy(Function(c) c))
-        Dim names As Label() = {forms.Form2.Label1, forms.Form2.Label2, forms.Form2.Label3, forms.Form2.Label4, forms.Form2.Label5, forms.Form2.Label6, forms.Form2.Label7, forms.Form2.Label8}
-        Return names.Select(Function(l) l.Text).Single(Function(name) letters(name) = letters(scrambled))
+        Dim fruitLabels As Label() = {forms.Form2.Label1, forms.Form2.Label2, forms.Form2.Label3, forms.Form2.Label4, forms.Form2.Label5, forms.Form2.Label6, forms.Form2.Label7, forms.Form2.Label8}
+        Return fruitLabels.Select(Function(l) l.Text).Single(Function(name) letters(name) = letters(scrambled))
     End Function
 
     <Fact>
